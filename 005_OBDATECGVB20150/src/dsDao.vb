@@ -1,0 +1,7 @@
+Partial Public Class dsDao
+End Class
+
+Namespace dsDaoTableAdapters
+    
+    
+End Namespace

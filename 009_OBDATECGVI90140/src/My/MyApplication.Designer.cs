@@ -1,0 +1,17 @@
+#pragma warning disable 1591
+
+namespace OBDATEC.GV.I90140.My {
+    
+    /// <summary>
+    /// Microsoft Visual Basic の My.Application Designer からのクラスです。
+    /// </summary>
+    /// <remarks>
+    /// このクラスは My.Application の動作を提供するために自動生成されています。
+    /// 
+    /// このファイルに変更を加える必要がある場合は、.vb ファイルをご覧ください。
+    /// </remarks>
+    [global::System.CodeDom.Compiler.GeneratedCodeAttribute("MyTemplate", "11.0.0.0")]
+    [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]
+    internal class MyApplication : global::Microsoft.VisualBasic.ApplicationServices.ApplicationBase {
+    }
+}
