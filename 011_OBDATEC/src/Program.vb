@@ -14,22 +14,28 @@ Public Module Program
             Return 0
         End If
 
-        Select Case args(0)
-            Case "B20140"
-                PrintTable(New OBDATEC.GV.B20140.dsDaoTableAdapters.実績_そごう西武TableAdapter().Fill(
-                           New OBDATEC.GV.B20140.dsDao.実績_そごう西武DataTable(), SlipModel(args, 1)))
-                Return 0
-            Case "B20150"
-                PrintTable(New OBDATEC.GV.B20150.dsDaoTableAdapters.RALVIROTableAdapter().Fill(
-                           New OBDATEC.GV.B20150.dsDao.RALVIRODataTable(), SlipModel(args, 1)))
-                Return 0
-            Case "B20120"
-                Dim model As clsMainModel = SlipModel(args, 2)
-                model.SearchPrm.送信ステータス = CInt(args(1))
-                PrintTable(New OBDATEC.GV.B20120.dsDaoTableAdapters.実績TableAdapter().Fill(
-                           New OBDATEC.GV.B20120.dsDao.実績DataTable(), model))
-                Return 0
-        End Select
+        Try
+            Select Case args(0)
+                Case "B20140"
+                    PrintTable(New OBDATEC.GV.B20140.dsDaoTableAdapters.実績_そごう西武TableAdapter().Fill(
+                               New OBDATEC.GV.B20140.dsDao.実績_そごう西武DataTable(), SlipModel(args, 1)))
+                    Return 0
+                Case "B20150"
+                    PrintTable(New OBDATEC.GV.B20150.dsDaoTableAdapters.RALVIROTableAdapter().Fill(
+                               New OBDATEC.GV.B20150.dsDao.RALVIRODataTable(), SlipModel(args, 1)))
+                    Return 0
+                Case "B20120"
+                    Dim model As clsMainModel = SlipModel(args, 2)
+                    model.SearchPrm.送信ステータス = CInt(args(1))
+                    PrintTable(New OBDATEC.GV.B20120.dsDaoTableAdapters.実績TableAdapter().Fill(
+                               New OBDATEC.GV.B20120.dsDao.実績DataTable(), model))
+                    Return 0
+            End Select
+        Catch ex As Exception
+            ' A report part's own error (such as a slip number that has no rows) ends the job with its message.
+            Console.Error.WriteLine(ex.Message)
+            Return 1
+        End Try
 
         Dim result As clsSystemStructure.処理結果
         Select Case args(0)
