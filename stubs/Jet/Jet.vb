@@ -47,8 +47,7 @@ Namespace Jet
             sql = Regex.Replace(sql, "(?<![\w.])(ISNULL|LEFT|RIGHT)\s*\(", "JET_$1(", RegexOptions.IgnoreCase)
             Dim top As Match = Regex.Match(sql, "^\s*SELECT\s+TOP\s+(\d+)\s", RegexOptions.IgnoreCase)
             If top.Success Then sql = "SELECT " & sql.Substring(top.Length) & " LIMIT " & top.Groups(1).Value
-            Dim tokens As List(Of String) = Tokenize(sql)
-            tokens = Tokenize(String.Concat(ExpandAliases(tokens)))
+            Dim tokens As List(Of String) = ExpandAliases(Tokenize(sql))
             Dim output As New List(Of String)
             JoinTexts(tokens, 0, tokens.Count, output)
             Return String.Concat(output.Select(Function(t) If(t = "/", "*1.0/", t)))
@@ -92,12 +91,15 @@ Namespace Jet
             Next
             items.Add(current)
 
+            ' Where an item ends in "AS alias", the index of that AS; else -1.
+            Dim asAt As List(Of Integer) = items.Select(
+                Function(item)
+                    Dim words As List(Of Integer) = Enumerable.Range(0, item.Count).Where(Function(k) item(k).Trim() <> "").ToList()
+                    Return If(words.Count >= 3 AndAlso IsWord(item(words(words.Count - 2)), "AS"), words(words.Count - 2), -1)
+                End Function).ToList()
             Dim aliases As New Dictionary(Of String, List(Of String))(StringComparer.OrdinalIgnoreCase)
-            For Each item As List(Of String) In items
-                Dim words As List(Of Integer) = Enumerable.Range(0, item.Count).Where(Function(k) item(k).Trim() <> "").ToList()
-                If words.Count >= 3 AndAlso IsWord(item(words(words.Count - 2)), "AS") Then
-                    aliases(item(words.Last())) = item.Take(words(words.Count - 2)).ToList()
-                End If
+            For n As Integer = 0 To items.Count - 1
+                If asAt(n) >= 0 Then aliases(items(n).Last(Function(t) t.Trim() <> "")) = items(n).Take(asAt(n)).ToList()
             Next
 
             Dim expand As Func(Of List(Of String), HashSet(Of String), List(Of String)) = Nothing
@@ -121,11 +123,10 @@ Namespace Jet
             For n As Integer = 0 To items.Count - 1
                 If n > 0 Then output.Add(",")
                 Dim item As List(Of String) = items(n)
-                Dim words As List(Of Integer) = Enumerable.Range(0, item.Count).Where(Function(k) item(k).Trim() <> "").ToList()
-                If words.Count >= 3 AndAlso IsWord(item(words(words.Count - 2)), "AS") Then
-                    Dim own As String = item(words.Last())
+                If asAt(n) >= 0 Then
+                    Dim own As String = item.Last(Function(t) t.Trim() <> "")
                     output.AddRange(expand(aliases(own), New HashSet(Of String)({own}, StringComparer.OrdinalIgnoreCase)))
-                    output.AddRange(item.Skip(words(words.Count - 2)))
+                    output.AddRange(item.Skip(asAt(n)))
                 Else
                     output.AddRange(expand(item, New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)))
                 End If
