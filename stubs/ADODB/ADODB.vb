@@ -195,18 +195,7 @@ Public Class Recordset
             sql = sql.Substring(0, oneTable.Groups(1).Index) & "rowid AS " & RowIdColumn & ", " & sql.Substring(oneTable.Groups(1).Index)
         End If
 
-        mColumns.Clear()
-        mRows.Clear()
-        Using cmd As SqliteCommand = mConnection.CreateCommand(sql, values), rd As SqliteDataReader = cmd.ExecuteReader()
-            For i As Integer = 0 To rd.FieldCount - 1
-                mColumns.Add(rd.GetName(i))
-            Next
-            Do While rd.Read()
-                Dim row(rd.FieldCount - 1) As Object
-                rd.GetValues(row)
-                mRows.Add(row)
-            Loop
-        End Using
+        mRows = Query(sql, values)
         mPosition = 0
         mNewRow = False
         mEdits.Clear()
@@ -246,15 +235,8 @@ Public Class Recordset
         End Using
         If mNewRow Then
             ' The inserted row becomes the current row, as read back from the table.
-            Using cmd As SqliteCommand = mConnection.CreateCommand("SELECT rowid AS " & RowIdColumn & ", * FROM " & mTable & " WHERE rowid = last_insert_rowid()", New Object() {}),
-                  rd As SqliteDataReader = cmd.ExecuteReader()
-                mColumns = Enumerable.Range(0, rd.FieldCount).Select(Function(i) rd.GetName(i)).ToList()
-                rd.Read()
-                Dim row(rd.FieldCount - 1) As Object
-                rd.GetValues(row)
-                mRows.Add(row)
-                mPosition = mRows.Count - 1
-            End Using
+            mRows.Add(Query("SELECT rowid AS " & RowIdColumn & ", * FROM " & mTable & " WHERE rowid = last_insert_rowid()", New Object() {})(0))
+            mPosition = mRows.Count - 1
         Else
             For i As Integer = 0 To names.Count - 1
                 CurrentRow()(mColumns.FindIndex(Function(c) c.Equals(names(i), StringComparison.OrdinalIgnoreCase))) = stored(i)
@@ -275,6 +257,20 @@ Public Class Recordset
         mEdits.Clear()
         mNewRow = False
     End Sub
+
+    ''' <summary>The rows of a query; its column names become the recordset's.</summary>
+    Private Function Query(ByVal sql As String, ByVal values As IEnumerable(Of Object)) As List(Of Object())
+        Dim rows As New List(Of Object())
+        Using cmd As SqliteCommand = mConnection.CreateCommand(sql, values), rd As SqliteDataReader = cmd.ExecuteReader()
+            mColumns = Enumerable.Range(0, rd.FieldCount).Select(Function(i) rd.GetName(i)).ToList()
+            Do While rd.Read()
+                Dim row(rd.FieldCount - 1) As Object
+                rd.GetValues(row)
+                rows.Add(row)
+            Loop
+        End Using
+        Return rows
+    End Function
 
     Private Function CurrentRow() As Object()
         Return mRows(mPosition)
