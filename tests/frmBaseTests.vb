@@ -73,8 +73,9 @@ Public Class frmBaseTests
         Using db As New TestFolder()
             Dim f As New frmBase()
             Dim boxes As List(Of String) = AnswerMessageBoxes(Sub() f.Show())
-            Assert.StartsWith("rC1008：【企業情報登録】が登録されていません。", String.Join("|", boxes))
+            Assert.StartsWith("rC1008：【企業情報登録】が登録されていません。", Assert.Single(boxes))
             Assert.False(f.Visible AndAlso Not f.IsDisposed)
+            Assert.False(File.Exists(OBDATEC.FW.Logger.clsLogWriter.LogFileName) AndAlso db.LogLines().Any(Function(l) l.Contains(vbTab & "ERROR" & vbTab)))
             f.Dispose()
         End Using
     End Sub

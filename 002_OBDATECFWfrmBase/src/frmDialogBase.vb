@@ -132,9 +132,10 @@ Partial Public Class frmDialogBase
             '企業情報テーブルの件数が0の場合、強制終了
             If mIsCheckKigyoMst AndAlso clsAppConfig.Get仕入企業テーブル().Rows.Count = 0 Then
                 CsShowErrMessage("rC1008：【企業情報登録】が登録されていません。【システム設定】の【企業情報登録】にて登録を行なって下さい。", "")
-                ' Close does not leave this handler. Resources, title, handlers and Init below
-                ' still run before the form closes. The empty target means no focus change.
+                ' Close does not leave this handler: leave it here, so nothing below runs on the
+                ' closed form. The empty target means no focus change.
                 Me.Close()
+                Exit Sub
             End If
             'ローード時にリソースを取得する
             getResourceData()

@@ -8,7 +8,7 @@ Namespace FW.SystemInfo
     ''' </summary>
     Public Class clsAppConfig
 
-        ''' <summary>"1" BMSOL, "2" iTERAN, "3" BMSOL Lite.</summary>
+        ''' <summary>"1", "2" or "3": picks the base screen's title, logo and version labels.</summary>
         Public Shared Function Getアプリケーション種別() As String
             Return My.Settings.アプリケーション種別
         End Function
