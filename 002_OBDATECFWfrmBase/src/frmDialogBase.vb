@@ -345,8 +345,8 @@ Partial Public Class frmDialogBase
                     ' Delete is re-registered to set the current cell to a null value.
                     ctl1.ShortcutKeyManager.Unregister(Keys.Delete)
                     ctl1.ShortcutKeyManager.Register(EditingActions.InputNullValue, Keys.Delete)
-                    ' Attached to KeyUp despite the handler's name.
-                    AddHandler ctl.KeyUp, AddressOf GcMultiRow1_KeyDown
+                    ' Attached to KeyDown, where the grid processes Enter, so Handled takes effect.
+                    AddHandler ctl.KeyDown, AddressOf GcMultiRow1_KeyDown
                 End If
 
                 ' mIsChangeButtonStyle must be set before Load to take effect.
@@ -827,6 +827,7 @@ Partial Public Class frmDialogBase
                     GMSVer = xmlDoc.SelectNodes("/IT2System/BASIC_INFO/VERSION")(0).InnerText
                 End If
             End If
+            softwareRKey.Close()
         End If
         Return GMSVer
     End Function
