@@ -174,10 +174,10 @@ Public Class SlipReportTests
     End Sub
 
     <Theory>
-    <InlineData("B20140", 0, 40, 0)>
-    <InlineData("B20120", 3, 3, 0)>
-    <InlineData("B20150", 0, 50, 1)>
-    Public Sub Start_PrintsTheSlipRows_AndAMissingSlipGivesThePartsOwnResult(code As String, status As Integer, rows As Integer, missingExit As Integer)
+    <InlineData("B20140", 0, 40)>
+    <InlineData("B20120", 3, 3)>
+    <InlineData("B20150", 0, 50)>
+    Public Sub Start_PrintsTheSlipRows_AndAMissingSlipOnlyTheColumnNames(code As String, status As Integer, rows As Integer)
         Using db As New TestFolder()
             db.AddCompany()
             WriteOrders(db, 2)
@@ -190,14 +190,14 @@ Public Class SlipReportTests
                 System.Console.SetOut(found)
                 Assert.Equal(0, Program.Main(args.Concat({Store, Supplier, "0000001", "0000002"}).ToArray()))
                 System.Console.SetOut(missing)
-                Assert.Equal(missingExit, Program.Main(args.Concat({Store, Supplier, "9999999"}).ToArray()))
+                Assert.Equal(0, Program.Main(args.Concat({Store, Supplier, "9999999"}).ToArray()))
             Finally
                 System.Console.SetOut(console)
             End Try
             Dim printed As String() = found.ToString().Split({Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
             Assert.Equal(rows + 1, printed.Length)
             Assert.Contains(vbTab & "BMP ", printed(1))
-            Assert.Equal(If(missingExit = 0, 1, 0), missing.ToString().Split({Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries).Length)
+            Assert.Equal(1, missing.ToString().Split({Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries).Length)
         End Using
     End Sub
 

@@ -32,7 +32,7 @@ Public Module Program
                     Return 0
             End Select
         Catch ex As Exception
-            ' A report part's own error (such as a slip number that has no rows) ends the job with its message.
+            ' A report part's own error (such as a failing query) ends the job with its message.
             Console.Error.WriteLine(ex.Message)
             Return 1
         End Try

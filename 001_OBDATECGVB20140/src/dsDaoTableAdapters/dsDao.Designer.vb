@@ -437,6 +437,7 @@ Namespace dsDaoTableAdapters
 				obj.Value = wRow("H_店舗").ToString & wRow("H_発注伝票番号").ToString
 				Dim wBarImage As System.Drawing.Image = obj.GetBarCodeImage(System.Drawing.Imaging.ImageFormat.Bmp)
 				wRow.SetField("F_バーコード", ByteArrayChange(wBarImage))
+				wBarImage.Dispose()
 				If wRow("M_数量") Is System.DBNull.Value Then
 					wRow.SetField("M_数量編集", DBNull.Value)
 				Else
@@ -470,7 +471,7 @@ Namespace dsDaoTableAdapters
 		Private Function ByteArrayChange(ByVal barcode As Image) As Byte()
 			Dim ms As New System.IO.MemoryStream()
 			barcode.Save(ms, System.Drawing.Imaging.ImageFormat.Bmp)
-			Dim byteBuffer(ms.Length) As Byte
+			Dim byteBuffer(ms.Length - 1) As Byte
 			'読み込み位置を先頭に戻す
 			ms.Seek(0, System.IO.SeekOrigin.Begin)
 			ms.Read(byteBuffer, 0, ms.Length)

@@ -540,6 +540,7 @@ Namespace dsDaoTableAdapters
                 bcImage.Value = pRow.Item("H_伝票番号").ToString
                 Image = bcImage.GetBarCodeImage(System.Drawing.Imaging.ImageFormat.Bmp)
                 pRow.SetField(Of Byte())("H_バーコード", バイト配列変換(Image))
+                Image.Dispose()
 
             Next
 
@@ -556,7 +557,7 @@ Namespace dsDaoTableAdapters
 
             Dim ms As System.IO.MemoryStream = New System.IO.MemoryStream()
             barcode.Save(ms, System.Drawing.Imaging.ImageFormat.Bmp)
-            Dim bytes(CInt(ms.Length)) As Byte
+            Dim bytes(CInt(ms.Length) - 1) As Byte
             ' Save leaves the stream position at its end, so it is rewound before reading.
             ms.Seek(0, IO.SeekOrigin.Begin)
             ms.Read(bytes, 0, CInt(ms.Length))

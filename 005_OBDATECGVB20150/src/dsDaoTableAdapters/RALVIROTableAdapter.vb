@@ -193,7 +193,8 @@ Partial Public Class RALVIROTableAdapter
             Next
 
             'Ｒブレイク処理
-            Dr(Dr.Length - 1).SetField(Of Integer)("X_FLAG", 1)
+            ' Slip numbers without rows leave no last row to mark, and the table is returned empty.
+            If Dr.Length > 0 Then Dr(Dr.Length - 1).SetField(Of Integer)("X_FLAG", 1)
             ' Closes the last slip, which no later change of slip number would reach.
             totalPage = Math.Floor((intPageNum + mciPageMaxCount - 2) / mciPageMaxCount)
             If Not hashTotalPage.ContainsKey(sDenNoBfr) Then
@@ -228,6 +229,7 @@ Partial Public Class RALVIROTableAdapter
                     'ONE PAGEに一度のみAdd
 
                     Dr(intRowCnt).SetField(Of Byte())("F_バーコード", ByteArrayChange(oBitmap))
+                    oBitmap.Dispose()
                     oBitmap = Nothing
                     System.GC.Collect()
                 End If
@@ -263,7 +265,7 @@ Partial Public Class RALVIROTableAdapter
             Dim ms As New System.IO.MemoryStream()   'MemoryStream作成
             'Imageをbyte[]に変換し、MemoryStreamに格納
             barcodeImage.Save(ms, System.Drawing.Imaging.ImageFormat.Bmp)
-            Dim bimage As Byte() = New Byte(ms.Length) {}
+            Dim bimage As Byte() = New Byte(ms.Length - 1) {}
             'MemoryStreamからbyte[]に変換
             ms.Seek(0, System.IO.SeekOrigin.Begin)
             ms.Read(bimage, 0, ms.Length)
@@ -307,7 +309,8 @@ Partial Public Class RALVIROTableAdapter
                     '次の25の倍数までの行数をまず求める
                     Dim MaxIndex As Integer = ((dtNew.Count - iRemaining) / mciPageMaxCount + 1) * mciPageMaxCount
                     '行№の取得
-                    Dim ilastRowNo As Integer = CInt(dtNew.Rows(dtNew.Count - 1)("M_発注伝票行番号"))
+                    ' A slip header without lines has a Null line number, taken as 0.
+                    Dim ilastRowNo As Integer = CInt(Val(dtNew.Rows(dtNew.Count - 1)("M_発注伝票行番号").ToString))
                     Dim dr As DataRow = Nothing
                     ' The template is a copy of the slip's first row, so header columns repeat on
                     ' every blank row while the detail columns below are cleared. ImportRow copies
