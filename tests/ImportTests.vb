@@ -5,14 +5,19 @@ Imports Xunit
 
 Public Class ImportTests
 
+    ''' <summary>Runs an import, answering the message boxes that an exception brings up.</summary>
     Private Shared Function Run(ByVal code As String, ByVal file As String) As clsSystemStructure.処理結果
-        Select Case code
-            Case "I90130" : Return I90130.clsInventoryUpdate.InventoryUpdate(file)
-            Case "B90120" : Return B90120.clsOrderUpdate.OrderUpdate(file)
-            Case "I90100" : Return I90100.clsPurchaseUpdate.PurchaseUpdate(file)
-            Case "I90120" : Return I90120.clsSalesDataUpdate.SalesDataUpdate(file)
-            Case Else : Return I90140.clsStockDemandUpdate.StockDemandUpdate(file)
-        End Select
+        Dim result As clsSystemStructure.処理結果
+        AnswerMessageBoxes(Sub()
+                               Select Case code
+                                   Case "I90130" : result = I90130.clsInventoryUpdate.InventoryUpdate(file)
+                                   Case "B90120" : result = B90120.clsOrderUpdate.OrderUpdate(file)
+                                   Case "I90100" : result = I90100.clsPurchaseUpdate.PurchaseUpdate(file)
+                                   Case "I90120" : result = I90120.clsSalesDataUpdate.SalesDataUpdate(file)
+                                   Case Else : result = I90140.clsStockDemandUpdate.StockDemandUpdate(file)
+                               End Select
+                           End Sub)
+        Return result
     End Function
 
     Private Shared Function Count(ByVal db As TestFolder, ByVal table As String) As Long
@@ -56,6 +61,23 @@ Public Class ImportTests
     End Sub
 
     <Theory>
+    <InlineData("I90130", 41)>
+    <InlineData("B90120", 74)>
+    <InlineData("I90100", 61)>
+    <InlineData("I90120", 59)>
+    <InlineData("I90140", 41)>
+    Public Sub AnErrorWhileWriting_GivesX999_AndRollsBack_SoTheNextImportRuns(code As String, gtinIndex As Integer)
+        Using db As New TestFolder()
+            db.AddCompany()
+            Dim records As List(Of String()) = ImportFiles.Records(code)
+            Dim good As String = ImportFiles.Write(records, "good.csv")
+            records(1) = Changed(records(1), gtinIndex, "ABC")
+            Assert.Equal("X999", Run(code, ImportFiles.Write(records)).ReturnCode)
+            Assert.Equal("X000", Run(code, good).ReturnCode)
+        End Using
+    End Sub
+
+    <Theory>
     <InlineData("2", 89, "X002")>
     <InlineData("1", 92, "X003")>
     Public Sub OrderImport_RefusesAMissingPriceOfItsTaxClass(taxClass As String, priceIndex As Integer, code As String)
@@ -81,6 +103,8 @@ Public Class ImportTests
             Assert.Equal(2, Count(db, "実績ヘダー"))
             Assert.Equal(3, Count(db, "実績明細"))
             Assert.Equal("メモ", db.Query("SELECT 発注メモ FROM 実績ヘダー WHERE 伝票番号 = '0000001'").Rows(0)(0))
+            Assert.Equal("X000", Run("B90120", ImportFiles.Write(ImportFiles.Records("B90120").Select(Function(r) Changed(r, 36, "")))).ReturnCode)
+            Assert.Equal(DBNull.Value, db.Query("SELECT 納入指定日 FROM 実績ヘダー WHERE 伝票番号 = '0000001'").Rows(0)(0))
 
             db.Exec("UPDATE 実績ヘダー SET 送受信ステータス = 1 WHERE 伝票番号 = '0000002'")
             Dim result As clsSystemStructure.処理結果 = Run("B90120", file)
@@ -154,6 +178,12 @@ Public Class ImportTests
 
             Run("I90140", ImportFiles.Write({records(1)}))
             Assert.Equal(1, Count(db, "在庫_需要状況明細"))
+
+            ' Each store/supplier pair of a file has its old lines cleared.
+            Dim otherPair As String() = Changed(records(1), 24, "4900000000009")
+            Run("I90140", ImportFiles.Write({records(0), otherPair}))
+            Run("I90140", ImportFiles.Write({records(0), Changed(otherPair, 57, "2015/11/30")}))
+            Assert.Equal(2, Count(db, "在庫_需要状況明細"))
         End Using
     End Sub
 

@@ -83,9 +83,11 @@ Public Class clsInventoryUpdate
         rtn.ReturnCode = ""
         rtn.ErrorMessage = ""
 
+        Dim fp As Microsoft.VisualBasic.FileIO.TextFieldParser = Nothing
+        Dim CN As Connection = Nothing
         Try
             ' The file is read with the system's default ANSI code page.
-            Dim fp = New Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default)
+            fp = New Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default)
             With fp
                 .TextFieldType = FileIO.FieldType.Delimited
                 .SetDelimiters(",")
@@ -132,7 +134,7 @@ Public Class clsInventoryUpdate
                         .TextFieldType = FileIO.FieldType.Delimited
                         .SetDelimiters(",")
 
-                        Dim CN As New Connection
+                        CN = New Connection
                         CN.Open(clsAppConfig.GetDB接続文字列)
                         ' Both tables are written on this one connection, and the commit comes
                         ' only after the last record. Records are therefore not committed one by
@@ -173,11 +175,17 @@ Public Class clsInventoryUpdate
             InventoryUpdate = rtn
 
         Catch ex As Exception
+            ' The file is closed, and the writes made so far are rolled back, releasing their locks.
+            If fp IsNot Nothing Then fp.Close()
+            If CN IsNot Nothing AndAlso CN.State = ObjectStateEnum.adStateOpen Then
+                CN.RollbackTrans()
+                CN.Close()
+            End If
             objfrmProgress.CsShowExceptionMessage(ex)
             objfrmProgress.Close()
 
-            ' This is the number of records written before the exception. An exception during the
-            ' check pass leaves it at 0.
+            ' This is the number of records handled before the exception, whose writes were rolled
+            ' back above. An exception during the check pass leaves it at 0.
             rtn.ExecCount = 更新件数
             rtn.ReturnCode = "X999"
             rtn.ErrorMessage = "例外発生:" & ex.Message

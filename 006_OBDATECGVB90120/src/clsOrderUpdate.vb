@@ -185,8 +185,10 @@ Public Class clsOrderUpdate
         OrderUpdate.ErrorMessage = ""
 
         '発注ファイル(CSV)をDBに登録する
+        Dim MyReader As Microsoft.VisualBasic.FileIO.TextFieldParser = Nothing
+        Dim CN As ADODB.Connection = Nothing
         Try
-            Dim MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default)
+            MyReader = New Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default)
             MyReader.TextFieldType = FileIO.FieldType.Delimited
             MyReader.SetDelimiters(",")
 
@@ -286,7 +288,7 @@ Public Class clsOrderUpdate
                 Dim before仕入企業コード As String = String.Empty
                 Dim before伝票番号 As String = String.Empty
 
-                Dim CN As New ADODB.Connection
+                CN = New ADODB.Connection
                 CN.Open(clsAppConfig.GetDB接続文字列)
                 CN.BeginTrans()
 
@@ -330,6 +332,12 @@ Public Class clsOrderUpdate
             frmP.Close()
 
         Catch ex As Exception
+            ' The file is closed, and the writes made so far are rolled back, releasing their locks.
+            If MyReader IsNot Nothing Then MyReader.Close()
+            If CN IsNot Nothing AndAlso CN.State = ADODB.ObjectStateEnum.adStateOpen Then
+                CN.RollbackTrans()
+                CN.Close()
+            End If
             frmP.CsShowExceptionMessage(ex)
             frmP.Close()
 
@@ -374,11 +382,17 @@ Public Class clsOrderUpdate
         sql.Append("       伝票番号         = '" & Fs_SQL文字列(row(発注メッセージ.発注伝票番号)) & "'")
 
         sqlstatment = sql.ToString
-        rsData.Open(sqlstatment, CN, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockPessimistic)
-        Do Until rsData.EOF = True
-            rtn = Integer.Parse(rsData.Fields("送受信ステータス").Value.ToString)
-            rsData.MoveNext()
-        Loop
+        Try
+            rsData.Open(sqlstatment, CN, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockPessimistic)
+            Do Until rsData.EOF = True
+                rtn = Integer.Parse(rsData.Fields("送受信ステータス").Value.ToString)
+                rsData.MoveNext()
+            Loop
+        Catch
+            CN.RollbackTrans()
+            CN.Close()
+            Throw
+        End Try
         CN.CommitTrans()
         CN.Close()
 
@@ -496,7 +510,7 @@ Public Class clsOrderUpdate
             rsData.Fields("品別番号").Value = row(発注メッセージ.品別番号)
             rsData.Fields("仕入区分").Value = row(発注メッセージ.仕入区分)
             rsData.Fields("仕入区分名称").Value = IIf(Trim(row(発注メッセージ.仕入区分名称)) = "", rsData.Fields("仕入区分名称").Value, row(発注メッセージ.仕入区分名称))
-            rsData.Fields("納入指定日").Value = row(発注メッセージ.納入指定日)
+            rsData.Fields("納入指定日").Value = IIf(Trim(row(発注メッセージ.納入指定日)) = "", DBNull.Value, row(発注メッセージ.納入指定日))
             rsData.Fields("店出予定日").Value = IIf(Trim(row(発注メッセージ.店出予定日)) = "", rsData.Fields("店出予定日").Value, row(発注メッセージ.店出予定日))
             rsData.Fields("発注日").Value = row(発注メッセージ.発注日)
             rsData.Fields("発注形態").Value = IIf(Trim(row(発注メッセージ.発注形態)) = "", rsData.Fields("発注形態").Value, row(発注メッセージ.発注形態))

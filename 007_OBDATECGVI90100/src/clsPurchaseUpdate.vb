@@ -112,10 +112,11 @@ Public Class clsPurchaseUpdate
         ret.ReturnCode = ""
         ret.ErrorMessage = ""
 
+        Dim parser As Microsoft.VisualBasic.FileIO.TextFieldParser = Nothing
+        Dim cn As ADODB.Connection = Nothing
         Try
             '1.仕入計上データのチェックを行う
             '1-1データ件数のカウント及び項目数をチェックする
-            Dim parser As Microsoft.VisualBasic.FileIO.TextFieldParser
             ' Encoding.Default is the system ANSI code page, so the file must be in that encoding.
             parser = New Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default)
             '読み込むファイルの形式はデリミタ付き
@@ -166,7 +167,7 @@ Public Class clsPurchaseUpdate
                 Dim bef伝票行番号_仕入_返品 As String = String.Empty
                 Dim bef仕入取引区分 As String = String.Empty
 
-                Dim cn As New ADODB.Connection
+                cn = New ADODB.Connection
                 'SQLサーバーに接続する
                 cn.Open(FW.SystemInfo.clsAppConfig.GetDB接続文字列)
 
@@ -251,6 +252,12 @@ Public Class clsPurchaseUpdate
             frmProgress.Close()
             Return ret
         Catch ex As Exception
+            ' The file is closed, and the writes made so far are rolled back, releasing their locks.
+            If parser IsNot Nothing Then parser.Close()
+            If cn IsNot Nothing AndAlso cn.State = ADODB.ObjectStateEnum.adStateOpen Then
+                cn.RollbackTrans()
+                cn.Close()
+            End If
             frmProgress.CsShowExceptionMessage(ex)
             frmProgress.Close()
 

@@ -29,11 +29,13 @@ Public Class clsSalesDataUpdate
         res.ReturnCode = ""
         res.ErrorMessage = ""
 
+        Dim myReader As Microsoft.VisualBasic.FileIO.TextFieldParser = Nothing
+        Dim Transaction As ADODB.Connection = Nothing
         Try
             '=======================================================================================================================
             '   ビジネスルールチェック(項目数チェック)
             '=======================================================================================================================
-            Dim myReader As Microsoft.VisualBasic.FileIO.TextFieldParser = _
+            myReader = _
                     New Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default)
             myReader.TextFieldType = FileIO.FieldType.Delimited
             myReader.SetDelimiters(",")
@@ -69,7 +71,7 @@ Public Class clsSalesDataUpdate
                 myReader.TextFieldType = FileIO.FieldType.Delimited
                 myReader.SetDelimiters(",")
 
-                Dim Transaction As New ADODB.Connection
+                Transaction = New ADODB.Connection
                 Transaction.Open(FW.SystemInfo.clsAppConfig.GetDB接続文字列)
                 Transaction.BeginTrans()
 
@@ -103,6 +105,12 @@ Public Class clsSalesDataUpdate
             Return res
 
         Catch ex As Exception
+            ' The file is closed, and the writes made so far are rolled back, releasing their locks.
+            If myReader IsNot Nothing Then myReader.Close()
+            If Transaction IsNot Nothing AndAlso Transaction.State = ADODB.ObjectStateEnum.adStateOpen Then
+                Transaction.RollbackTrans()
+                Transaction.Close()
+            End If
             進行状況.CsShowExceptionMessage(ex)
             進行状況.Close()
             res.ExecCount = WritedCnt

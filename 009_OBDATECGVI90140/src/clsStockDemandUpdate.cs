@@ -72,7 +72,8 @@ namespace OBDATEC.GV.I90140
             long updcnt = 0;
             long line = 0;
             int progress = 0;
-            bool HeaderDeleteFLG = false;
+            // The store/supplier pairs whose old headers and lines this file has cleared.
+            System.Collections.Generic.HashSet<string> HeaderDeleteKeys = new System.Collections.Generic.HashSet<string>();
 
             frmProgress frmProgress = new frmProgress();
             frmProgress.Show();
@@ -83,10 +84,12 @@ namespace OBDATEC.GV.I90140
             StockDemandUpdate.ReturnCode = "";
             StockDemandUpdate.ErrorMessage = "";
 
+            Microsoft.VisualBasic.FileIO.TextFieldParser TFparser = null;
+            Connection CN = null;
             try
             {
                 // The system default ANSI encoding is used for both passes.
-                Microsoft.VisualBasic.FileIO.TextFieldParser TFparser = new Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default);
+                TFparser = new Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default);
                 TFparser.TextFieldType = Microsoft.VisualBasic.FileIO.FieldType.Delimited;
                 TFparser.SetDelimiters(",");
 
@@ -140,7 +143,7 @@ namespace OBDATEC.GV.I90140
                     string Before商品コード_ＧＴＩＮ = string.Empty;
 
                     //接続先(ADODB.Connection
-                    Connection CN = new ADODB.Connection();
+                    CN = new ADODB.Connection();
                     CN.Open(clsAppConfig.GetDB接続文字列());
                     // All deletes and inserts share one transaction. It is committed only after
                     // every row is processed, and an exception skips the commit.
@@ -151,11 +154,10 @@ namespace OBDATEC.GV.I90140
                         string[] row = TFparser.ReadFields();
 
                         // 主キー単位での初回読込みの場合はヘダー情報、明細情報を一括削除
-                        if (HeaderDeleteFLG == false)
+                        if (HeaderDeleteKeys.Add(row[(int)在庫需要状況メッセージ.百貨店企業ＧＬＮ] + "," + row[(int)在庫需要状況メッセージ.仕入企業ＧＬＮ]))
                         {
                             Fs_在庫_需要状況ヘダー削除(CN, row);
                             Fs_在庫_需要状況明細削除(CN, row);
-                            HeaderDeleteFLG = true;
                         }
 
                         // 在庫_需要状況ヘダー登録更新
@@ -197,13 +199,21 @@ namespace OBDATEC.GV.I90140
             }
             catch (Exception ex)
             {
+                // The file is closed, and the writes made so far are rolled back, releasing their
+                // locks.
+                if (TFparser != null) TFparser.Close();
+                if (CN != null && CN.State == (int)ObjectStateEnum.adStateOpen)
+                {
+                    CN.RollbackTrans();
+                    CN.Close();
+                }
                 // The message is shown before the form closes. The exception is not rethrown, and
                 // the caller sees X999.
                 frmProgress.CsShowExceptionMessage(ex);
                 frmProgress.Close();
 
-                // On failure, ExecCount holds the number of detail rows added before the error. On
-                // success it holds the number of rows read.
+                // On failure, ExecCount holds the number of detail rows added before the error, now
+                // rolled back. On success it holds the number of rows read.
                 StockDemandUpdate.ExecCount = updcnt;
                 StockDemandUpdate.ReturnCode = "X999";
                 StockDemandUpdate.ErrorMessage = "例外発生:" + ex.Message;

@@ -39,6 +39,11 @@ Public Enum AffectEnum
     adAffectCurrent = 1
 End Enum
 
+Public Enum ObjectStateEnum
+    adStateClosed = 0
+    adStateOpen = 1
+End Enum
+
 Public Class Connection
     Friend Inner As SqliteConnection
     Private mTransaction As SqliteTransaction
@@ -60,6 +65,17 @@ Public Class Connection
         mTransaction.Commit()
         mTransaction = Nothing
     End Sub
+
+    Public Sub RollbackTrans()
+        mTransaction.Rollback()
+        mTransaction = Nothing
+    End Sub
+
+    Public ReadOnly Property State As Integer
+        Get
+            Return If(Inner Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+        End Get
+    End Property
 
     Public Sub Close()
         If mTransaction IsNot Nothing Then mTransaction.Rollback()

@@ -200,13 +200,15 @@ Namespace Jet
         ''' <summary>
         ''' The value to store in a column of the declared type: a date (or text that reads as one)
         ''' in a DATETIME column as its one text form, a number or numeric text in a number column as
-        ''' a number, a number in a TEXT column as its text. Anything else is stored as it is.
+        ''' a number, a number in a TEXT column as its text. Text that is no date in a DATETIME
+        ''' column is refused, as Jet refuses it. Anything else is stored as it is.
         ''' </summary>
         Public Function ToColumnValue(ByVal value As Object, ByVal declaredType As String) As Object
             If value Is Nothing Then Return DBNull.Value
             If declaredType = "DATETIME" Then
                 If TypeOf value Is Date Then Return CDate(value).ToString(DateFormat, CultureInfo.InvariantCulture)
                 If TypeOf value Is String AndAlso IsDate(value) Then Return CDate(value).ToString(DateFormat, CultureInfo.InvariantCulture)
+                If TypeOf value Is String Then Throw New InvalidCastException("データ型が一致しません: '" & CStr(value) & "'")
             ElseIf declaredType = "INTEGER" OrElse declaredType = "NUMERIC" Then
                 Dim n As Decimal
                 If (TypeOf value Is String OrElse IsNumeric(value)) AndAlso
