@@ -356,7 +356,7 @@ Namespace dsDaoTableAdapters
             ' One "?" per slip number, comma separated; for example, three slip numbers give
             ' "?,?,?". This count must equal the number of slip parameters added after the SQL is
             ' built. At least one slip number is needed for the IN list to be valid SQL.
-            For Each strSQL_TEXT As String In poModel.SearchPrm.伝票番号
+            For Each denpyoNo As String In poModel.SearchPrm.伝票番号
 
                 If strSEQ = String.Empty Then
                     strSEQ = "?"
@@ -507,8 +507,8 @@ Namespace dsDaoTableAdapters
             ' string.
             Adapter.SelectCommand.Parameters.AddWithValue("?", If(poModel.SearchPrm.百貨店企業ＧＬＮ, String.Empty))
             Adapter.SelectCommand.Parameters.AddWithValue("?", If(poModel.SearchPrm.仕入企業ＧＬＮ, String.Empty))
-            For Each strSQL_TEXT As String In poModel.SearchPrm.伝票番号
-                Adapter.SelectCommand.Parameters.AddWithValue("?", If(strSQL_TEXT, String.Empty))
+            For Each denpyoNo As String In poModel.SearchPrm.伝票番号
+                Adapter.SelectCommand.Parameters.AddWithValue("?", If(denpyoNo, String.Empty))
             Next
             ' Unlike the designer Fill, this overload never clears pdtTbl, whatever
             ' ClearBeforeFill says. Rows already present stay and get a barcode again in the loop
