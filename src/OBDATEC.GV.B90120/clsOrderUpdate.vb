@@ -285,7 +285,7 @@ Public Class clsOrderUpdate
                 MyReader.TextFieldType = FileIO.FieldType.Delimited
                 MyReader.SetDelimiters(",")
                 Dim before百貨店企業ＧＬＮ As String = String.Empty
-                Dim before仕入企業コード As String = String.Empty
+                Dim before仕入企業ＧＬＮ As String = String.Empty
                 Dim before伝票番号 As String = String.Empty
 
                 CN = New ADODB.Connection
@@ -293,7 +293,7 @@ Public Class clsOrderUpdate
                 CN.BeginTrans()
 
                 before百貨店企業ＧＬＮ = ""
-                before仕入企業コード = ""
+                before仕入企業ＧＬＮ = ""
                 before伝票番号 = ""
                 '1行ずつデータを処理する
                 Do Until MyReader.EndOfData
@@ -302,7 +302,7 @@ Public Class clsOrderUpdate
                     Dim currentRow As String() = MyReader.ReadFields()
 
                     If before百貨店企業ＧＬＮ <> currentRow(発注メッセージ.百貨店企業ＧＬＮ) _
-                       Or before仕入企業コード <> currentRow(発注メッセージ.仕入企業ＧＬＮ) _
+                       Or before仕入企業ＧＬＮ <> currentRow(発注メッセージ.仕入企業ＧＬＮ) _
                        Or before伝票番号 <> currentRow(発注メッセージ.発注伝票番号) Then
                         Fs_実績ヘダー登録更新_発注(CN, currentRow)
                     End If
@@ -311,7 +311,7 @@ Public Class clsOrderUpdate
                     execRec = execRec + 1
 
                     before百貨店企業ＧＬＮ = currentRow(発注メッセージ.百貨店企業ＧＬＮ)
-                    before仕入企業コード = currentRow(発注メッセージ.仕入企業ＧＬＮ)
+                    before仕入企業ＧＬＮ = currentRow(発注メッセージ.仕入企業ＧＬＮ)
                     before伝票番号 = currentRow(発注メッセージ.発注伝票番号)
                     ' プログレスバー表示
                     frmP.pgb_進行状況.Value = CInt(execRec / totalRec * 100)

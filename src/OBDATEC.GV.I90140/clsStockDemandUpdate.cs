@@ -65,7 +65,7 @@ namespace OBDATEC.GV.I90140
         {
             // The result starts as empty, and a code is set only on success, on a count error or
             // on an exception.
-            clsSystemStructure.処理結果 StockDemandUpdate = new clsSystemStructure.処理結果();
+            clsSystemStructure.処理結果 rtn = new clsSystemStructure.処理結果();
 
             bool Check_ERR = false;
             long msgcnt = 0;
@@ -73,16 +73,16 @@ namespace OBDATEC.GV.I90140
             long line = 0;
             int progress = 0;
             // The store/supplier pairs whose old headers and lines this file has cleared.
-            System.Collections.Generic.HashSet<string> HeaderDeleteKeys = new System.Collections.Generic.HashSet<string>();
+            HashSet<string> HeaderDeleteKeys = new HashSet<string>();
 
             frmProgress frmProgress = new frmProgress();
             frmProgress.Show();
             frmProgress.Lbl_状況.Text = "在庫・需要状況データチェック中";
             frmProgress.Refresh();
 
-            StockDemandUpdate.ExecCount = 0;
-            StockDemandUpdate.ReturnCode = "";
-            StockDemandUpdate.ErrorMessage = "";
+            rtn.ExecCount = 0;
+            rtn.ReturnCode = "";
+            rtn.ErrorMessage = "";
 
             Microsoft.VisualBasic.FileIO.TextFieldParser TFparser = null;
             Connection CN = null;
@@ -105,9 +105,9 @@ namespace OBDATEC.GV.I90140
                     {
                         // 項目数が正しくありません
                         Check_ERR = true;
-                        StockDemandUpdate.ExecCount = 0;
-                        StockDemandUpdate.ReturnCode = "X001";
-                        StockDemandUpdate.ErrorMessage = msgcnt + "レコード目の項目数が正しくありません。(項目数:" + row.Count() + ")";
+                        rtn.ExecCount = 0;
+                        rtn.ReturnCode = "X001";
+                        rtn.ErrorMessage = msgcnt + "レコード目の項目数が正しくありません。(項目数:" + row.Count() + ")";
                         // Stopping here leaves Check_ERR true, so the update pass is skipped and
                         // nothing is written. The result is X001 with ExecCount 0.
                         break;
@@ -190,9 +190,9 @@ namespace OBDATEC.GV.I90140
 
                     TFparser.Close();
 
-                    StockDemandUpdate.ExecCount = line;
-                    StockDemandUpdate.ReturnCode = "X000";
-                    StockDemandUpdate.ErrorMessage = "正常終了";
+                    rtn.ExecCount = line;
+                    rtn.ReturnCode = "X000";
+                    rtn.ErrorMessage = "正常終了";
                 }
 
                 frmProgress.Close();
@@ -214,12 +214,12 @@ namespace OBDATEC.GV.I90140
 
                 // On failure, ExecCount holds the number of detail rows added before the error, now
                 // rolled back. On success it holds the number of rows read.
-                StockDemandUpdate.ExecCount = updcnt;
-                StockDemandUpdate.ReturnCode = "X999";
-                StockDemandUpdate.ErrorMessage = "例外発生:" + ex.Message;
+                rtn.ExecCount = updcnt;
+                rtn.ReturnCode = "X999";
+                rtn.ErrorMessage = "例外発生:" + ex.Message;
             }
 
-            return StockDemandUpdate;
+            return rtn;
         }
 
         /// <summary>
