@@ -30,7 +30,7 @@ Public Class clsSalesDataUpdate
         res.ErrorMessage = ""
 
         Dim myReader As Microsoft.VisualBasic.FileIO.TextFieldParser = Nothing
-        Dim Transaction As ADODB.Connection = Nothing
+        Dim CN As ADODB.Connection = Nothing
         Try
             '=======================================================================================================================
             '   ビジネスルールチェック(項目数チェック)
@@ -71,20 +71,20 @@ Public Class clsSalesDataUpdate
                 myReader.TextFieldType = FileIO.FieldType.Delimited
                 myReader.SetDelimiters(",")
 
-                Transaction = New ADODB.Connection
-                Transaction.Open(FW.SystemInfo.clsAppConfig.GetDB接続文字列)
-                Transaction.BeginTrans()
+                CN = New ADODB.Connection
+                CN.Open(FW.SystemInfo.clsAppConfig.GetDB接続文字列)
+                CN.BeginTrans()
 
                 '売上レシート明細の最大SEQ取得
-                Max_SEQ = Ff_最大SEQ取得(Transaction)
+                Max_SEQ = Ff_最大SEQ取得(CN)
 
                 Do Until myReader.EndOfData     '最後までループ
                     Dim currentRow As String() = myReader.ReadFields()
                     '日別売上レシート集計更新
-                    Fs_日別売上実績登録更新(Transaction, currentRow)
+                    Fs_日別売上実績登録更新(CN, currentRow)
                     '売上レシート明細登録
                     Max_SEQ = Max_SEQ + 1
-                    Fs_売上レシート明細登録(Transaction, currentRow, Max_SEQ)
+                    Fs_売上レシート明細登録(CN, currentRow, Max_SEQ)
 
                     '処理件数
                     WritedCnt = WritedCnt + 1
@@ -92,8 +92,8 @@ Public Class clsSalesDataUpdate
                     進行状況.pgb_進行状況.Value = CInt(WritedCnt / ReadedCnt * 100)
                     進行状況.pgb_進行状況.Refresh()
                 Loop
-                Transaction.CommitTrans()
-                Transaction.Close()
+                CN.CommitTrans()
+                CN.Close()
                 'ファイルクローズ
                 myReader.Close()
                 res.ExecCount = WritedCnt
@@ -107,9 +107,9 @@ Public Class clsSalesDataUpdate
         Catch ex As Exception
             ' The file is closed, and the writes made so far are rolled back, releasing their locks.
             If myReader IsNot Nothing Then myReader.Close()
-            If Transaction IsNot Nothing AndAlso Transaction.State = ADODB.ObjectStateEnum.adStateOpen Then
-                Transaction.RollbackTrans()
-                Transaction.Close()
+            If CN IsNot Nothing AndAlso CN.State = ADODB.ObjectStateEnum.adStateOpen Then
+                CN.RollbackTrans()
+                CN.Close()
             End If
             進行状況.CsShowExceptionMessage(ex)
             進行状況.Close()
@@ -144,43 +144,43 @@ Public Class clsSalesDataUpdate
         '該当DUMMYデータのPOS商品コードに単品ダラー型番を保留しておく。
         '商品コード_GTIN(Dummy) = 0、取引先型番 = DUMMY、POS商品コード = 単品ダラー型番とする
         '単品ダラー区分 = Jとする。
-        If Trim(row(CInt(POS売上メッセージ.商品コード_ＧＴＩＮ))) = "" Then
+        If Trim(row(POS売上メッセージ.商品コード_ＧＴＩＮ)) = "" Then
             商品コード_GTIN = ""
-            If Trim(row(CInt(POS売上メッセージ.取引先型番))) <> "" Then
+            If Trim(row(POS売上メッセージ.取引先型番)) <> "" Then
                 単品ダラー区分 = "J"
-                単品ダラー商品コード = row(CInt(POS売上メッセージ.取引先型番)) & row(CInt(POS売上メッセージ.メーカーカラーコード)) & row(CInt(POS売上メッセージ.メーカーサイズコード))
+                単品ダラー商品コード = row(POS売上メッセージ.取引先型番) & row(POS売上メッセージ.メーカーカラーコード) & row(POS売上メッセージ.メーカーサイズコード)
             Else
                 単品ダラー区分 = "D"
-                単品ダラー商品コード = row(CInt(POS売上メッセージ.百貨店商品コード)) & _
-                                        row(CInt(POS売上メッセージ.百貨店商品補助コード)) & _
-                                        row(CInt(POS売上メッセージ.取引条件コード))
+                単品ダラー商品コード = row(POS売上メッセージ.百貨店商品コード) & _
+                                        row(POS売上メッセージ.百貨店商品補助コード) & _
+                                        row(POS売上メッセージ.取引条件コード)
                 If Trim(単品ダラー商品コード) = "" Then 単品ダラー商品コード = "設定なし"
             End If
         Else
-            商品コード_GTIN = CDec(row(CInt(POS売上メッセージ.商品コード_ＧＴＩＮ)))
+            商品コード_GTIN = CDec(row(POS売上メッセージ.商品コード_ＧＴＩＮ))
             単品ダラー区分 = "J"
-            単品ダラー商品コード = CDec(row(CInt(POS売上メッセージ.商品コード_ＧＴＩＮ)))
+            単品ダラー商品コード = CDec(row(POS売上メッセージ.商品コード_ＧＴＩＮ))
         End If
 
-        If Trim(row(CInt(POS売上メッセージ.実売単価税抜))) = "" Then
+        If Trim(row(POS売上メッセージ.実売単価税抜)) = "" Then
             実売単価税抜 = 0
         Else
-            実売単価税抜 = row(CInt(POS売上メッセージ.実売単価税抜))
+            実売単価税抜 = row(POS売上メッセージ.実売単価税抜)
         End If
-        If Trim(row(CInt(POS売上メッセージ.実売単価税込))) = "" Then
+        If Trim(row(POS売上メッセージ.実売単価税込)) = "" Then
             実売単価税込 = 0
         Else
-            実売単価税込 = row(CInt(POS売上メッセージ.実売単価税込))
+            実売単価税込 = row(POS売上メッセージ.実売単価税込)
         End If
 
         sbSQL.Append("SELECT * FROM 日別売上レシート集計 ")
-        sbSQL.Append("WHERE  百貨店企業ＧＬＮ     = '" & Ff_SQL文字列(row(CInt(POS売上メッセージ.百貨店企業ＧＬＮ))) & "' AND ")
-        sbSQL.Append("       仕入企業ＧＬＮ       = '" & Ff_SQL文字列(row(CInt(POS売上メッセージ.仕入企業ＧＬＮ))) & "' AND ")
-        sbSQL.Append("       計上店舗ＧＬＮ       = '" & Ff_SQL文字列(row(CInt(POS売上メッセージ.計上店舗ＧＬＮ))) & "' AND ")
-        sbSQL.Append("       売上取引区分         = '" & Ff_SQL文字列(row(CInt(POS売上メッセージ.売上取引区分))) & "' AND ")
-        sbSQL.Append("       発生計上区分         = '" & Ff_SQL文字列(row(CInt(POS売上メッセージ.発生計上区分))) & "' AND ")
-        sbSQL.Append("       売上日               = #" & Replace(row(CInt(POS売上メッセージ.売上日)), "#", "") & "# AND ")
-        sbSQL.Append("       品別番号             = '" & Ff_SQL文字列(row(CInt(POS売上メッセージ.品別番号))) & "' AND ")
+        sbSQL.Append("WHERE  百貨店企業ＧＬＮ     = '" & Ff_SQL文字列(row(POS売上メッセージ.百貨店企業ＧＬＮ)) & "' AND ")
+        sbSQL.Append("       仕入企業ＧＬＮ       = '" & Ff_SQL文字列(row(POS売上メッセージ.仕入企業ＧＬＮ)) & "' AND ")
+        sbSQL.Append("       計上店舗ＧＬＮ       = '" & Ff_SQL文字列(row(POS売上メッセージ.計上店舗ＧＬＮ)) & "' AND ")
+        sbSQL.Append("       売上取引区分         = '" & Ff_SQL文字列(row(POS売上メッセージ.売上取引区分)) & "' AND ")
+        sbSQL.Append("       発生計上区分         = '" & Ff_SQL文字列(row(POS売上メッセージ.発生計上区分)) & "' AND ")
+        sbSQL.Append("       売上日               = #" & Replace(row(POS売上メッセージ.売上日), "#", "") & "# AND ")
+        sbSQL.Append("       品別番号             = '" & Ff_SQL文字列(row(POS売上メッセージ.品別番号)) & "' AND ")
         sbSQL.Append("       商品コード           = '" & Ff_SQL文字列(単品ダラー商品コード) & "' AND ")
         sbSQL.Append("       実売単価税抜         = " & 実売単価税抜 & " AND ")
         sbSQL.Append("       実売単価税込         = " & 実売単価税込)
@@ -190,73 +190,73 @@ Public Class clsSalesDataUpdate
 
         If RS.EOF Then
             RS.AddNew()
-            RS.Fields("百貨店企業ＧＬＮ").Value = row(CInt(POS売上メッセージ.百貨店企業ＧＬＮ))
-            RS.Fields("百貨店企業コード").Value = row(CInt(POS売上メッセージ.百貨店企業コード))
-            RS.Fields("百貨店企業名").Value = row(CInt(POS売上メッセージ.百貨店企業名))
-            RS.Fields("仕入企業ＧＬＮ").Value = row(CInt(POS売上メッセージ.仕入企業ＧＬＮ))
-            RS.Fields("仕入企業コード").Value = row(CInt(POS売上メッセージ.仕入企業コード))
-            RS.Fields("仕入企業名").Value = row(CInt(POS売上メッセージ.仕入企業名))
-            RS.Fields("計上店舗ＧＬＮ").Value = row(CInt(POS売上メッセージ.計上店舗ＧＬＮ))
-            RS.Fields("計上店舗名").Value = row(CInt(POS売上メッセージ.計上店舗名))
-            RS.Fields("売上取引区分").Value = row(CInt(POS売上メッセージ.売上取引区分))
-            RS.Fields("発生計上区分").Value = row(CInt(POS売上メッセージ.発生計上区分))
-            RS.Fields("売上日").Value = row(CInt(POS売上メッセージ.売上日))
-            RS.Fields("品別番号").Value = row(CInt(POS売上メッセージ.品別番号))
+            RS.Fields("百貨店企業ＧＬＮ").Value = row(POS売上メッセージ.百貨店企業ＧＬＮ)
+            RS.Fields("百貨店企業コード").Value = row(POS売上メッセージ.百貨店企業コード)
+            RS.Fields("百貨店企業名").Value = row(POS売上メッセージ.百貨店企業名)
+            RS.Fields("仕入企業ＧＬＮ").Value = row(POS売上メッセージ.仕入企業ＧＬＮ)
+            RS.Fields("仕入企業コード").Value = row(POS売上メッセージ.仕入企業コード)
+            RS.Fields("仕入企業名").Value = row(POS売上メッセージ.仕入企業名)
+            RS.Fields("計上店舗ＧＬＮ").Value = row(POS売上メッセージ.計上店舗ＧＬＮ)
+            RS.Fields("計上店舗名").Value = row(POS売上メッセージ.計上店舗名)
+            RS.Fields("売上取引区分").Value = row(POS売上メッセージ.売上取引区分)
+            RS.Fields("発生計上区分").Value = row(POS売上メッセージ.発生計上区分)
+            RS.Fields("売上日").Value = row(POS売上メッセージ.売上日)
+            RS.Fields("品別番号").Value = row(POS売上メッセージ.品別番号)
             RS.Fields("商品コード").Value = 単品ダラー商品コード
             RS.Fields("単品ダラー区分").Value = 単品ダラー区分
-            RS.Fields("百貨店商品コード").Value = row(CInt(POS売上メッセージ.百貨店商品コード))
-            RS.Fields("百貨店商品補助コード").Value = row(CInt(POS売上メッセージ.百貨店商品補助コード))
-            RS.Fields("取引条件コード").Value = row(CInt(POS売上メッセージ.取引条件コード))
-            RS.Fields("合計売上数量").Value = CDec(row(CInt(POS売上メッセージ.売上数量)))
-            RS.Fields("合計実売金額税抜").Value = CDec(IIf(Trim(row(CInt(POS売上メッセージ.実売金額税抜))) = "", "0", row(CInt(POS売上メッセージ.実売金額税抜))))
-            RS.Fields("合計実売金額税込").Value = CDec(IIf(Trim(row(CInt(POS売上メッセージ.実売金額税込))) = "", "0", row(CInt(POS売上メッセージ.実売金額税込))))
-            RS.Fields("仕入区分").Value = row(CInt(POS売上メッセージ.仕入区分))
+            RS.Fields("百貨店商品コード").Value = row(POS売上メッセージ.百貨店商品コード)
+            RS.Fields("百貨店商品補助コード").Value = row(POS売上メッセージ.百貨店商品補助コード)
+            RS.Fields("取引条件コード").Value = row(POS売上メッセージ.取引条件コード)
+            RS.Fields("合計売上数量").Value = CDec(row(POS売上メッセージ.売上数量))
+            RS.Fields("合計実売金額税抜").Value = CDec(IIf(Trim(row(POS売上メッセージ.実売金額税抜)) = "", "0", row(POS売上メッセージ.実売金額税抜)))
+            RS.Fields("合計実売金額税込").Value = CDec(IIf(Trim(row(POS売上メッセージ.実売金額税込)) = "", "0", row(POS売上メッセージ.実売金額税込)))
+            RS.Fields("仕入区分").Value = row(POS売上メッセージ.仕入区分)
             RS.Fields("商品コード_ＧＴＩＮ").Value = 商品コード_GTIN
-            RS.Fields("取引先型番").Value = row(CInt(POS売上メッセージ.取引先型番))
-            RS.Fields("取引先型番補助").Value = row(CInt(POS売上メッセージ.取引先型番補助))
-            RS.Fields("商品名称").Value = row(CInt(POS売上メッセージ.商品名称))
-            RS.Fields("商品名称半角カナ").Value = row(CInt(POS売上メッセージ.商品名称半角カナ))
-            RS.Fields("メーカーカラーコード").Value = row(CInt(POS売上メッセージ.メーカーカラーコード))
-            RS.Fields("カラー名称半角カナ").Value = row(CInt(POS売上メッセージ.カラー名称半角カナ))
-            RS.Fields("カラー名称").Value = row(CInt(POS売上メッセージ.カラー名称))
-            RS.Fields("メーカーサイズコード").Value = row(CInt(POS売上メッセージ.メーカーサイズコード))
-            RS.Fields("サイズ名称半角カナ").Value = row(CInt(POS売上メッセージ.サイズ名称半角カナ))
-            RS.Fields("サイズ名称").Value = row(CInt(POS売上メッセージ.サイズ名称))
+            RS.Fields("取引先型番").Value = row(POS売上メッセージ.取引先型番)
+            RS.Fields("取引先型番補助").Value = row(POS売上メッセージ.取引先型番補助)
+            RS.Fields("商品名称").Value = row(POS売上メッセージ.商品名称)
+            RS.Fields("商品名称半角カナ").Value = row(POS売上メッセージ.商品名称半角カナ)
+            RS.Fields("メーカーカラーコード").Value = row(POS売上メッセージ.メーカーカラーコード)
+            RS.Fields("カラー名称半角カナ").Value = row(POS売上メッセージ.カラー名称半角カナ)
+            RS.Fields("カラー名称").Value = row(POS売上メッセージ.カラー名称)
+            RS.Fields("メーカーサイズコード").Value = row(POS売上メッセージ.メーカーサイズコード)
+            RS.Fields("サイズ名称半角カナ").Value = row(POS売上メッセージ.サイズ名称半角カナ)
+            RS.Fields("サイズ名称").Value = row(POS売上メッセージ.サイズ名称)
             RS.Fields("実売単価税抜").Value = 実売単価税抜
             RS.Fields("実売単価税込").Value = 実売単価税込
-            RS.Fields("小売指示売単価税抜").Value = IIf(Trim(row(CInt(POS売上メッセージ.小売指示売単価税抜))) = "", System.DBNull.Value, row(CInt(POS売上メッセージ.小売指示売単価税抜)))
-            RS.Fields("小売指示売単価税込").Value = IIf(Trim(row(CInt(POS売上メッセージ.小売指示売単価税込))) = "", System.DBNull.Value, row(CInt(POS売上メッセージ.小売指示売単価税込)))
+            RS.Fields("小売指示売単価税抜").Value = IIf(Trim(row(POS売上メッセージ.小売指示売単価税抜)) = "", System.DBNull.Value, row(POS売上メッセージ.小売指示売単価税抜))
+            RS.Fields("小売指示売単価税込").Value = IIf(Trim(row(POS売上メッセージ.小売指示売単価税込)) = "", System.DBNull.Value, row(POS売上メッセージ.小売指示売単価税込))
             RS.Fields("初回作成日").Value = Now
             RS.Fields("最終更新日").Value = Now
         Else
-            RS.Fields("百貨店企業コード").Value = row(CInt(POS売上メッセージ.百貨店企業コード))
-            RS.Fields("百貨店企業名").Value = row(CInt(POS売上メッセージ.百貨店企業名))
-            RS.Fields("仕入企業コード").Value = row(CInt(POS売上メッセージ.仕入企業コード))
-            RS.Fields("仕入企業名").Value = row(CInt(POS売上メッセージ.仕入企業名))
-            RS.Fields("計上店舗名").Value = row(CInt(POS売上メッセージ.計上店舗名))
+            RS.Fields("百貨店企業コード").Value = row(POS売上メッセージ.百貨店企業コード)
+            RS.Fields("百貨店企業名").Value = row(POS売上メッセージ.百貨店企業名)
+            RS.Fields("仕入企業コード").Value = row(POS売上メッセージ.仕入企業コード)
+            RS.Fields("仕入企業名").Value = row(POS売上メッセージ.仕入企業名)
+            RS.Fields("計上店舗名").Value = row(POS売上メッセージ.計上店舗名)
             RS.Fields("単品ダラー区分").Value = 単品ダラー区分
-            RS.Fields("百貨店商品コード").Value = row(CInt(POS売上メッセージ.百貨店商品コード))
-            RS.Fields("百貨店商品補助コード").Value = row(CInt(POS売上メッセージ.百貨店商品補助コード))
-            RS.Fields("取引条件コード").Value = row(CInt(POS売上メッセージ.取引条件コード))
+            RS.Fields("百貨店商品コード").Value = row(POS売上メッセージ.百貨店商品コード)
+            RS.Fields("百貨店商品補助コード").Value = row(POS売上メッセージ.百貨店商品補助コード)
+            RS.Fields("取引条件コード").Value = row(POS売上メッセージ.取引条件コード)
 
-            RS.Fields("合計売上数量").Value = CDec(RS.Fields("合計売上数量").Value) + CDec(row(CInt(POS売上メッセージ.売上数量)))
-            RS.Fields("合計実売金額税抜").Value = CDec(RS.Fields("合計実売金額税抜").Value) + CDec(IIf(Trim(row(CInt(POS売上メッセージ.実売金額税抜))) = "", "0", row(CInt(POS売上メッセージ.実売金額税抜))))
-            RS.Fields("合計実売金額税込").Value = CDec(RS.Fields("合計実売金額税込").Value) + CDec(IIf(Trim(row(CInt(POS売上メッセージ.実売金額税込))) = "", "0", row(CInt(POS売上メッセージ.実売金額税込))))
+            RS.Fields("合計売上数量").Value = CDec(RS.Fields("合計売上数量").Value) + CDec(row(POS売上メッセージ.売上数量))
+            RS.Fields("合計実売金額税抜").Value = CDec(RS.Fields("合計実売金額税抜").Value) + CDec(IIf(Trim(row(POS売上メッセージ.実売金額税抜)) = "", "0", row(POS売上メッセージ.実売金額税抜)))
+            RS.Fields("合計実売金額税込").Value = CDec(RS.Fields("合計実売金額税込").Value) + CDec(IIf(Trim(row(POS売上メッセージ.実売金額税込)) = "", "0", row(POS売上メッセージ.実売金額税込)))
 
-            RS.Fields("仕入区分").Value = row(CInt(POS売上メッセージ.仕入区分))
+            RS.Fields("仕入区分").Value = row(POS売上メッセージ.仕入区分)
             RS.Fields("商品コード_ＧＴＩＮ").Value = 商品コード_GTIN
-            RS.Fields("取引先型番").Value = row(CInt(POS売上メッセージ.取引先型番))
-            RS.Fields("取引先型番補助").Value = row(CInt(POS売上メッセージ.取引先型番補助))
-            RS.Fields("商品名称").Value = row(CInt(POS売上メッセージ.商品名称))
-            RS.Fields("商品名称半角カナ").Value = row(CInt(POS売上メッセージ.商品名称半角カナ))
-            RS.Fields("メーカーカラーコード").Value = row(CInt(POS売上メッセージ.メーカーカラーコード))
-            RS.Fields("カラー名称半角カナ").Value = row(CInt(POS売上メッセージ.カラー名称半角カナ))
-            RS.Fields("カラー名称").Value = row(CInt(POS売上メッセージ.カラー名称))
-            RS.Fields("メーカーサイズコード").Value = row(CInt(POS売上メッセージ.メーカーサイズコード))
-            RS.Fields("サイズ名称半角カナ").Value = row(CInt(POS売上メッセージ.サイズ名称半角カナ))
-            RS.Fields("サイズ名称").Value = row(CInt(POS売上メッセージ.サイズ名称))
-            RS.Fields("小売指示売単価税抜").Value = IIf(Trim(row(CInt(POS売上メッセージ.小売指示売単価税抜))) = "", System.DBNull.Value, row(CInt(POS売上メッセージ.小売指示売単価税抜)))
-            RS.Fields("小売指示売単価税込").Value = IIf(Trim(row(CInt(POS売上メッセージ.小売指示売単価税込))) = "", System.DBNull.Value, row(CInt(POS売上メッセージ.小売指示売単価税込)))
+            RS.Fields("取引先型番").Value = row(POS売上メッセージ.取引先型番)
+            RS.Fields("取引先型番補助").Value = row(POS売上メッセージ.取引先型番補助)
+            RS.Fields("商品名称").Value = row(POS売上メッセージ.商品名称)
+            RS.Fields("商品名称半角カナ").Value = row(POS売上メッセージ.商品名称半角カナ)
+            RS.Fields("メーカーカラーコード").Value = row(POS売上メッセージ.メーカーカラーコード)
+            RS.Fields("カラー名称半角カナ").Value = row(POS売上メッセージ.カラー名称半角カナ)
+            RS.Fields("カラー名称").Value = row(POS売上メッセージ.カラー名称)
+            RS.Fields("メーカーサイズコード").Value = row(POS売上メッセージ.メーカーサイズコード)
+            RS.Fields("サイズ名称半角カナ").Value = row(POS売上メッセージ.サイズ名称半角カナ)
+            RS.Fields("サイズ名称").Value = row(POS売上メッセージ.サイズ名称)
+            RS.Fields("小売指示売単価税抜").Value = IIf(Trim(row(POS売上メッセージ.小売指示売単価税抜)) = "", System.DBNull.Value, row(POS売上メッセージ.小売指示売単価税抜))
+            RS.Fields("小売指示売単価税込").Value = IIf(Trim(row(POS売上メッセージ.小売指示売単価税込)) = "", System.DBNull.Value, row(POS売上メッセージ.小売指示売単価税込))
             RS.Fields("最終更新日").Value = Now
         End If
 
@@ -313,8 +313,8 @@ Public Class clsSalesDataUpdate
         Dim RS As New ADODB.Recordset
         Dim 単品ダラー区分 As String = String.Empty
 
-        If Trim(row(CInt(POS売上メッセージ.商品コード_ＧＴＩＮ))) = "" Then
-            If Trim(row(CInt(POS売上メッセージ.取引先型番))) <> "" Then
+        If Trim(row(POS売上メッセージ.商品コード_ＧＴＩＮ)) = "" Then
+            If Trim(row(POS売上メッセージ.取引先型番)) <> "" Then
                 単品ダラー区分 = "J"
             Else
                 単品ダラー区分 = "D"
@@ -332,62 +332,62 @@ Public Class clsSalesDataUpdate
         If RS.EOF Then
             RS.AddNew()
             RS.Fields("SEQ").Value = SEQ
-            RS.Fields("百貨店企業ＧＬＮ").Value = row(CInt(POS売上メッセージ.百貨店企業ＧＬＮ))
-            RS.Fields("百貨店企業コード").Value = row(CInt(POS売上メッセージ.百貨店企業コード))
-            RS.Fields("百貨店企業名").Value = row(CInt(POS売上メッセージ.百貨店企業名))
-            RS.Fields("仕入企業ＧＬＮ").Value = row(CInt(POS売上メッセージ.仕入企業ＧＬＮ))
-            RS.Fields("仕入企業コード").Value = row(CInt(POS売上メッセージ.仕入企業コード))
-            RS.Fields("仕入企業名").Value = row(CInt(POS売上メッセージ.仕入企業名))
-            RS.Fields("計上店舗ＧＬＮ").Value = row(CInt(POS売上メッセージ.計上店舗ＧＬＮ))
-            RS.Fields("計上店舗名").Value = row(CInt(POS売上メッセージ.計上店舗名))
-            RS.Fields("解約店舗ＧＬＮ").Value = row(CInt(POS売上メッセージ.解約店舗ＧＬＮ))
-            RS.Fields("解約店舗名").Value = row(CInt(POS売上メッセージ.解約店舗名))
-            RS.Fields("仕入企業事業所ＧＬＮ").Value = row(CInt(POS売上メッセージ.仕入企業事業所ＧＬＮ))
-            RS.Fields("仕入企業事業所コード").Value = row(CInt(POS売上メッセージ.仕入企業事業所コード))
-            RS.Fields("データ処理番号").Value = row(CInt(POS売上メッセージ.データ処理番号))
-            RS.Fields("売上取引区分").Value = row(CInt(POS売上メッセージ.売上取引区分))
-            RS.Fields("発生計上区分").Value = row(CInt(POS売上メッセージ.発生計上区分))
-            RS.Fields("売上日").Value = row(CInt(POS売上メッセージ.売上日))
-            RS.Fields("販売時刻").Value = row(CInt(POS売上メッセージ.販売時刻))
-            RS.Fields("POS番号").Value = row(CInt(POS売上メッセージ.POS番号))
-            RS.Fields("POSレシート番号").Value = row(CInt(POS売上メッセージ.POSレシート番号))
-            RS.Fields("販売場所コード").Value = row(CInt(POS売上メッセージ.販売場所コード))
-            RS.Fields("品別番号").Value = row(CInt(POS売上メッセージ.品別番号))
-            RS.Fields("百貨店商品コード").Value = row(CInt(POS売上メッセージ.百貨店商品コード))
-            RS.Fields("百貨店商品補助コード").Value = row(CInt(POS売上メッセージ.百貨店商品補助コード))
-            RS.Fields("取引条件コード").Value = row(CInt(POS売上メッセージ.取引条件コード))
-            RS.Fields("売上数量").Value = row(CInt(POS売上メッセージ.売上数量))
-            RS.Fields("実売単価税抜").Value = IIf(Trim(row(CInt(POS売上メッセージ.実売単価税抜))) = "", System.DBNull.Value, row(CInt(POS売上メッセージ.実売単価税抜)))
-            RS.Fields("実売単価税込").Value = IIf(Trim(row(CInt(POS売上メッセージ.実売単価税込))) = "", System.DBNull.Value, row(CInt(POS売上メッセージ.実売単価税込)))
-            RS.Fields("実売金額税抜").Value = IIf(Trim(row(CInt(POS売上メッセージ.実売金額税抜))) = "", System.DBNull.Value, row(CInt(POS売上メッセージ.実売金額税抜)))
-            RS.Fields("実売金額税込").Value = IIf(Trim(row(CInt(POS売上メッセージ.実売金額税込))) = "", System.DBNull.Value, row(CInt(POS売上メッセージ.実売金額税込)))
-            RS.Fields("値引額").Value = IIf(Trim(row(CInt(POS売上メッセージ.値引額))) = "", System.DBNull.Value, row(CInt(POS売上メッセージ.値引額)))
-            RS.Fields("割引額").Value = IIf(Trim(row(CInt(POS売上メッセージ.割引額))) = "", System.DBNull.Value, row(CInt(POS売上メッセージ.割引額)))
-            RS.Fields("仕入区分").Value = row(CInt(POS売上メッセージ.仕入区分))
-            RS.Fields("プロパー・セール区分").Value = row(CInt(POS売上メッセージ.プロパー_セール区分))
-            RS.Fields("社販区分").Value = row(CInt(POS売上メッセージ.社販区分))
-            RS.Fields("外商販売区分").Value = row(CInt(POS売上メッセージ.外商販売区分))
-            RS.Fields("販売員コード").Value = row(CInt(POS売上メッセージ.販売員コード))
-            RS.Fields("ターゲット属性").Value = row(CInt(POS売上メッセージ.ターゲット属性))
-            RS.Fields("ターゲット属性補助").Value = row(CInt(POS売上メッセージ.ターゲット属性補助))
-            If Trim(row(CInt(POS売上メッセージ.商品コード_ＧＴＩＮ))) = "" Then
+            RS.Fields("百貨店企業ＧＬＮ").Value = row(POS売上メッセージ.百貨店企業ＧＬＮ)
+            RS.Fields("百貨店企業コード").Value = row(POS売上メッセージ.百貨店企業コード)
+            RS.Fields("百貨店企業名").Value = row(POS売上メッセージ.百貨店企業名)
+            RS.Fields("仕入企業ＧＬＮ").Value = row(POS売上メッセージ.仕入企業ＧＬＮ)
+            RS.Fields("仕入企業コード").Value = row(POS売上メッセージ.仕入企業コード)
+            RS.Fields("仕入企業名").Value = row(POS売上メッセージ.仕入企業名)
+            RS.Fields("計上店舗ＧＬＮ").Value = row(POS売上メッセージ.計上店舗ＧＬＮ)
+            RS.Fields("計上店舗名").Value = row(POS売上メッセージ.計上店舗名)
+            RS.Fields("解約店舗ＧＬＮ").Value = row(POS売上メッセージ.解約店舗ＧＬＮ)
+            RS.Fields("解約店舗名").Value = row(POS売上メッセージ.解約店舗名)
+            RS.Fields("仕入企業事業所ＧＬＮ").Value = row(POS売上メッセージ.仕入企業事業所ＧＬＮ)
+            RS.Fields("仕入企業事業所コード").Value = row(POS売上メッセージ.仕入企業事業所コード)
+            RS.Fields("データ処理番号").Value = row(POS売上メッセージ.データ処理番号)
+            RS.Fields("売上取引区分").Value = row(POS売上メッセージ.売上取引区分)
+            RS.Fields("発生計上区分").Value = row(POS売上メッセージ.発生計上区分)
+            RS.Fields("売上日").Value = row(POS売上メッセージ.売上日)
+            RS.Fields("販売時刻").Value = row(POS売上メッセージ.販売時刻)
+            RS.Fields("POS番号").Value = row(POS売上メッセージ.POS番号)
+            RS.Fields("POSレシート番号").Value = row(POS売上メッセージ.POSレシート番号)
+            RS.Fields("販売場所コード").Value = row(POS売上メッセージ.販売場所コード)
+            RS.Fields("品別番号").Value = row(POS売上メッセージ.品別番号)
+            RS.Fields("百貨店商品コード").Value = row(POS売上メッセージ.百貨店商品コード)
+            RS.Fields("百貨店商品補助コード").Value = row(POS売上メッセージ.百貨店商品補助コード)
+            RS.Fields("取引条件コード").Value = row(POS売上メッセージ.取引条件コード)
+            RS.Fields("売上数量").Value = row(POS売上メッセージ.売上数量)
+            RS.Fields("実売単価税抜").Value = IIf(Trim(row(POS売上メッセージ.実売単価税抜)) = "", System.DBNull.Value, row(POS売上メッセージ.実売単価税抜))
+            RS.Fields("実売単価税込").Value = IIf(Trim(row(POS売上メッセージ.実売単価税込)) = "", System.DBNull.Value, row(POS売上メッセージ.実売単価税込))
+            RS.Fields("実売金額税抜").Value = IIf(Trim(row(POS売上メッセージ.実売金額税抜)) = "", System.DBNull.Value, row(POS売上メッセージ.実売金額税抜))
+            RS.Fields("実売金額税込").Value = IIf(Trim(row(POS売上メッセージ.実売金額税込)) = "", System.DBNull.Value, row(POS売上メッセージ.実売金額税込))
+            RS.Fields("値引額").Value = IIf(Trim(row(POS売上メッセージ.値引額)) = "", System.DBNull.Value, row(POS売上メッセージ.値引額))
+            RS.Fields("割引額").Value = IIf(Trim(row(POS売上メッセージ.割引額)) = "", System.DBNull.Value, row(POS売上メッセージ.割引額))
+            RS.Fields("仕入区分").Value = row(POS売上メッセージ.仕入区分)
+            RS.Fields("プロパー・セール区分").Value = row(POS売上メッセージ.プロパー_セール区分)
+            RS.Fields("社販区分").Value = row(POS売上メッセージ.社販区分)
+            RS.Fields("外商販売区分").Value = row(POS売上メッセージ.外商販売区分)
+            RS.Fields("販売員コード").Value = row(POS売上メッセージ.販売員コード)
+            RS.Fields("ターゲット属性").Value = row(POS売上メッセージ.ターゲット属性)
+            RS.Fields("ターゲット属性補助").Value = row(POS売上メッセージ.ターゲット属性補助)
+            If Trim(row(POS売上メッセージ.商品コード_ＧＴＩＮ)) = "" Then
                 RS.Fields("商品コード_ＧＴＩＮ").Value = ""
             Else
-                RS.Fields("商品コード_ＧＴＩＮ").Value = CDec(row(CInt(POS売上メッセージ.商品コード_ＧＴＩＮ)))
+                RS.Fields("商品コード_ＧＴＩＮ").Value = CDec(row(POS売上メッセージ.商品コード_ＧＴＩＮ))
             End If
-            RS.Fields("取引先型番").Value = row(CInt(POS売上メッセージ.取引先型番))
-            RS.Fields("取引先型番補助").Value = row(CInt(POS売上メッセージ.取引先型番補助))
-            RS.Fields("商品名称").Value = row(CInt(POS売上メッセージ.商品名称))
-            RS.Fields("商品名称半角カナ").Value = row(CInt(POS売上メッセージ.商品名称半角カナ))
-            RS.Fields("メーカーカラーコード").Value = row(CInt(POS売上メッセージ.メーカーカラーコード))
-            RS.Fields("カラー名称半角カナ").Value = row(CInt(POS売上メッセージ.カラー名称半角カナ))
-            RS.Fields("カラー名称").Value = row(CInt(POS売上メッセージ.カラー名称))
-            RS.Fields("メーカーサイズコード").Value = row(CInt(POS売上メッセージ.メーカーサイズコード))
-            RS.Fields("サイズ名称半角カナ").Value = row(CInt(POS売上メッセージ.サイズ名称半角カナ))
-            RS.Fields("サイズ名称").Value = row(CInt(POS売上メッセージ.サイズ名称))
-            RS.Fields("小売指示売単価税抜").Value = IIf(Trim(row(CInt(POS売上メッセージ.小売指示売単価税抜))) = "", System.DBNull.Value, row(CInt(POS売上メッセージ.小売指示売単価税抜)))
-            RS.Fields("小売指示売単価税込").Value = IIf(Trim(row(CInt(POS売上メッセージ.小売指示売単価税込))) = "", System.DBNull.Value, row(CInt(POS売上メッセージ.小売指示売単価税込)))
-            RS.Fields("販売場所区分").Value = row(CInt(POS売上メッセージ.販売場所区分))
+            RS.Fields("取引先型番").Value = row(POS売上メッセージ.取引先型番)
+            RS.Fields("取引先型番補助").Value = row(POS売上メッセージ.取引先型番補助)
+            RS.Fields("商品名称").Value = row(POS売上メッセージ.商品名称)
+            RS.Fields("商品名称半角カナ").Value = row(POS売上メッセージ.商品名称半角カナ)
+            RS.Fields("メーカーカラーコード").Value = row(POS売上メッセージ.メーカーカラーコード)
+            RS.Fields("カラー名称半角カナ").Value = row(POS売上メッセージ.カラー名称半角カナ)
+            RS.Fields("カラー名称").Value = row(POS売上メッセージ.カラー名称)
+            RS.Fields("メーカーサイズコード").Value = row(POS売上メッセージ.メーカーサイズコード)
+            RS.Fields("サイズ名称半角カナ").Value = row(POS売上メッセージ.サイズ名称半角カナ)
+            RS.Fields("サイズ名称").Value = row(POS売上メッセージ.サイズ名称)
+            RS.Fields("小売指示売単価税抜").Value = IIf(Trim(row(POS売上メッセージ.小売指示売単価税抜)) = "", System.DBNull.Value, row(POS売上メッセージ.小売指示売単価税抜))
+            RS.Fields("小売指示売単価税込").Value = IIf(Trim(row(POS売上メッセージ.小売指示売単価税込)) = "", System.DBNull.Value, row(POS売上メッセージ.小売指示売単価税込))
+            RS.Fields("販売場所区分").Value = row(POS売上メッセージ.販売場所区分)
             RS.Fields("初回作成日").Value = Now
             RS.Fields("最終更新日").Value = Now
             RS.Fields("単品ダラー区分").Value = 単品ダラー区分
