@@ -134,7 +134,7 @@ Partial Public Class RALVIROTableAdapter
             pdtTbl = Me.MakeDummyRow(pdtTbl, poModel.SearchPrm.伝票番号)
 
             Dim oBarCode As New BarCode   'バーコードオブジェクト
-            oBarCode._Type = 8
+            oBarCode._Type = BarCodeType.CODE39
             oBarCode.CheckCharMode = False
             oBarCode.ShowMessage = False
 
