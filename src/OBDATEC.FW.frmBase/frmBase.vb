@@ -55,8 +55,7 @@ Public Class frmBase
         Me.oLogWriter.ScreenNm = Me.mtitle
         Me.oLogWriter.BtnNm = String.Empty
 
-        Dim s As String = "◆" & psTxt & "◆"
-        Lbl_Title.Text = s
+        Lbl_Title.Text = "◆" & psTxt & "◆"
     End Sub
 
     ''' <summary>

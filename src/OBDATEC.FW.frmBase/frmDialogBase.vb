@@ -387,9 +387,6 @@ Partial Public Class frmDialogBase
                 If TypeOf gcm.CurrentCell Is ButtonCell Then
                     If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Return Then
                         e.Handled = True
-                        Dim rowIndex As Integer = gcm.CurrentCellPosition.RowIndex
-                        Dim cellIndex As Integer = gcm.CurrentCellPosition.CellIndex
-                        Dim cellName As String = gcm.CurrentCellPosition.CellName
                         SendKeys.SendWait(" ")
                         Exit Sub
                     End If
@@ -612,8 +609,6 @@ Partial Public Class frmDialogBase
 #Region "エラーログ登録用"
 
     Protected Sub WriteLogData(ByVal prmMessage As String, ByVal ex As Exception)
-        Dim strLogTbl As String = String.Empty
-        Dim strLogMessage As String = String.Empty
 
         Try
 
@@ -698,7 +693,6 @@ Partial Public Class frmDialogBase
     ''' <remarks></remarks>
     Protected Sub getResourceData()
         Dim rm As System.Resources.ResourceManager = Nothing
-        Dim myAssembly As System.Reflection.Assembly = System.Reflection.Assembly.GetExecutingAssembly()
 
         ' At design time the kind stays "1". Kinds "1", "2" and "3" choose the resource set; any
         ' other value clears the logo, title and icon. A missing resource name yields Nothing.

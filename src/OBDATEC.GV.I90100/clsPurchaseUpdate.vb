@@ -97,7 +97,6 @@ Public Class clsPurchaseUpdate
         ' After the first pass this holds the number of records read. On a field-count error it is
         ' the position of the failing record, starting at 1.
         Dim 件数 As Long = 0  'ファイルの件数(0始まり)
-        Dim キャンセル件数 As Long = 0 '登録を行わなかったファイル
         Dim 更新件数 As Long = 0 '登録を行ったファイルの件数
         Dim count As Integer = 0 'プログレスバーの更新用
 

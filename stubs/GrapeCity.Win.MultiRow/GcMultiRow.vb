@@ -31,12 +31,6 @@ Public Class Template
     Public Property Row As Row
 End Class
 
-Public Structure CellPosition
-    Public RowIndex As Integer
-    Public CellIndex As Integer
-    Public CellName As String
-End Structure
-
 ''' <summary>The keys that run an editing action.</summary>
 Public Class ShortcutKeyManager
     Public ReadOnly Property Actions As New Dictionary(Of Keys, EditingActions)
@@ -67,7 +61,6 @@ Public Class GcMultiRow
     Public ReadOnly Property ColumnHeaders As New List(Of ColumnHeaderSection)
     Public ReadOnly Property Rows As New List(Of Row)
     Public Property CurrentCell As Cell
-    Public Property CurrentCellPosition As CellPosition
 
     Public Property Template As Template
         Get
